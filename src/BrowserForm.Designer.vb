@@ -1,0 +1,49 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class BrowserForm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        WebBrowser1 = New WebBrowser()
+        SuspendLayout()
+        ' 
+        ' WebBrowser1
+        ' 
+        WebBrowser1.Dock = DockStyle.Fill
+        WebBrowser1.Location = New Point(0, 0)
+        WebBrowser1.Name = "WebBrowser1"
+        WebBrowser1.Size = New Size(1024, 768)
+        WebBrowser1.TabIndex = 0
+        ' 
+        ' BrowserForm
+        ' 
+        AutoScaleDimensions = New SizeF(7F, 15F)
+        AutoScaleMode = AutoScaleMode.Font
+        ClientSize = New Size(1024, 768)
+        Controls.Add(WebBrowser1)
+        Name = "BrowserForm"
+        StartPosition = FormStartPosition.CenterScreen
+        Text = "BotBox — "
+        ResumeLayout(False)
+    End Sub
+
+    Friend WithEvents WebBrowser1 As WebBrowser
+End Class
