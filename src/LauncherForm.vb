@@ -16,7 +16,7 @@ Public Class LauncherForm
     End Sub
 
     Private Sub LaunchButton_Click(sender As Object, e As EventArgs) Handles LaunchButton.Click
-        BrowserForm.Text += ProviderComboBox.Text
+        BrowserForm.Text = "BotBox — " + ProviderComboBox.Text
         ' Strips the suffix added on load so the text matches the enum member name again; both "
         ' (Uncensored)" strings must stay identical.
         BrowserForm.Provider = BrowserForm.MatchEnum(ProviderComboBox.Text.Replace(" (Uncensored)", ""))
